@@ -62,7 +62,7 @@ Public Class GSJS
                 AIR.Enabled = False
                 AIR.Text = ""
                 Jiao.Enabled = False
-                Jiao.Text = ""
+                Jiao.SelectedIndex = -1
             Case "中空玻璃"
                 GLASS2.Enabled = True
                 GLASS2.Text = "6"
@@ -72,7 +72,7 @@ Public Class GSJS
                 AIR.Enabled = True
                 AIR.Text = "12"
                 Jiao.Enabled = False
-                Jiao.Text = ""
+                Jiao.SelectedIndex = -1
             Case "夹层玻璃"
                 GLASS2.Enabled = True
                 GLASS2.Text = "6"
@@ -103,7 +103,7 @@ Public Class GSJS
                 AIR.Enabled = True
                 AIR.Text = "24"
                 Jiao.Enabled = False
-                Jiao.Text = ""
+                Jiao.SelectedIndex = -1
         End Select
     End Sub
 
