@@ -38,9 +38,13 @@ Public Class GSJS
             m = 2.56 * (Val(GLASS1.Text) + Val(GLASS2.Text) + Val(GLASS3.Text))
             Gs = 13.5 * Math.Log10(m) + 13 + Val(AIR.Text) / 10
         End If
-        ' Val reads empty text as 0, and a zero total thickness makes Log10 return negative
-        ' infinity.
-        GSL.Text = Format(Math.Abs(Gs), "0.000")
+        ' Val reads empty or non-numeric text as 0. Without a positive total thickness there is no
+        ' result: the box is left empty, so 选取 keeps the main window's value.
+        If m > 0 Then
+            GSL.Text = Format(Math.Abs(Gs), "0.000")
+        Else
+            GSL.Text = ""
+        End If
     End Sub
 
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click

@@ -101,5 +101,11 @@ Public Class JobsTests
         calc.OK.PerformClick()
         Assert.False(calc.Visible)
         Assert.Equal("30", Forms.Properties.GSL.Text)
+        ' A cleared thickness gives no result, not an infinite one.
+        OpenCalculator().GLASS1.Text = ""
+        calc.Js.PerformClick()
+        Assert.Equal("", calc.GSL.Text)
+        calc.OK.PerformClick()
+        Assert.Equal("30", Forms.Properties.GSL.Text)
     End Sub
 End Class
