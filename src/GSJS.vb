@@ -1,6 +1,6 @@
 Public Class GSJS
     Dim Gs As Single, m As Single, Gsj As Single
-    Private Sub TGJS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub GSJS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting the type fires LX_SelectedIndexChanged, which sets the other boxes before GLASS1
         ' gets its default.
         LX.Text = "单片玻璃"
