@@ -1,5 +1,5 @@
-' The jobs of shared/jobs.md, run through the program's default form instances as a user runs them.
-Public Class JobsTests
+' The program, run through its default form instances as a user runs it.
+Public Class ProgramTests
     Implements IDisposable
 
     Private Class App
